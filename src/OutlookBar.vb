@@ -72,6 +72,11 @@ Public Class OutlookBar
         Color.FromArgb(255, 217, 170), Color.FromArgb(255, 187, 110),
         Color.FromArgb(255, 189, 105), Color.FromArgb(251, 140, 60)}
 
+    ' Height of the strip that holds, as icon-only cells this wide, the buttons that don't fit as rows.
+    Friend Const StripHeight As Integer = 32
+
+    Private hovered As OutlookBarButton
+
     Public Sub New()
         SetStyle(ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint Or
                  ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw, True)
@@ -92,13 +97,29 @@ Public Class OutlookBar
     Public Property OutlookBarLineColor As Color
     Public Property Renderer As Renderer
 
+    ' How many buttons stand as rows: all when they fit, else as many as fit above the strip.
+    Private Function RowCount() As Integer
+        If Buttons.Count * ButtonHeight <= Height Then Return Buttons.Count
+        Return Math.Max(0, (Height - StripHeight) \ ButtonHeight)
+    End Function
+
     Private Function ButtonBounds(ByVal index As Integer) As Rectangle
-        Return New Rectangle(0, index * ButtonHeight, Width, ButtonHeight)
+        Dim rows As Integer = RowCount()
+        If index < rows Then Return New Rectangle(0, index * ButtonHeight, Width, ButtonHeight)
+        Return New Rectangle((index - rows) * StripHeight, Height - StripHeight, StripHeight, StripHeight)
+    End Function
+
+    ' The button, row or strip cell, that a point of the bar falls on; Nothing where there is none.
+    Friend Function ButtonAt(ByVal point As Point) As OutlookBarButton
+        For i As Integer = 0 To Buttons.Count - 1
+            If ButtonBounds(i).Contains(point) Then Return Buttons(i)
+        Next
+        Return Nothing
     End Function
 
     ' The top and bottom colour of a button in its present state, by the bar's Renderer.
     Private Function StateColors(ByVal button As OutlookBarButton) As Color()
-        Dim state As Integer = If(button.Selected, 2, 0)
+        Dim state As Integer = If(button.Selected, 2, 0) + If(button Is hovered, 1, 0)
         Dim colors As Color()
         Select Case Renderer
             Case Renderer.Outlook2003
@@ -117,6 +138,7 @@ Public Class OutlookBar
     Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
         MyBase.OnPaint(e)
         Dim g As Graphics = e.Graphics
+        Dim rows As Integer = RowCount()
         Using line As New Pen(OutlookBarLineColor), format As New StringFormat(StringFormatFlags.NoWrap)
             format.LineAlignment = StringAlignment.Center
             For i As Integer = 0 To Buttons.Count - 1
@@ -132,13 +154,36 @@ Public Class OutlookBar
                     g.DrawIcon(button.Image, New Rectangle(bounds.X + 4, bounds.Y + (bounds.Height - side) \ 2, side, side))
                     textLeft += side + 4
                 End If
-                Using textBrush As New SolidBrush(If(button.Selected, ForeColorSelected, ForeColor))
-                    g.DrawString(button.Text, Font, textBrush,
-                                 New RectangleF(bounds.X + textLeft, bounds.Y, bounds.Width - textLeft, bounds.Height), format)
-                End Using
+                If i < rows Then
+                    Using textBrush As New SolidBrush(If(button.Selected, ForeColorSelected, ForeColor))
+                        g.DrawString(button.Text, Font, textBrush,
+                                     New RectangleF(bounds.X + textLeft, bounds.Y, bounds.Width - textLeft, bounds.Height), format)
+                    End Using
+                End If
                 g.DrawRectangle(line, bounds)
             Next
             g.DrawRectangle(line, 0, 0, Width - 1, Height - 1)
         End Using
+    End Sub
+
+    Protected Overrides Sub OnMouseMove(ByVal e As MouseEventArgs)
+        MyBase.OnMouseMove(e)
+        Dim button As OutlookBarButton = ButtonAt(e.Location)
+        If button IsNot hovered Then
+            hovered = button
+            Invalidate()
+        End If
+    End Sub
+
+    Protected Overrides Sub OnMouseLeave(ByVal e As EventArgs)
+        MyBase.OnMouseLeave(e)
+        hovered = Nothing
+        Invalidate()
+    End Sub
+
+    Protected Overrides Sub OnMouseClick(ByVal e As MouseEventArgs)
+        MyBase.OnMouseClick(e)
+        Dim button As OutlookBarButton = ButtonAt(e.Location)
+        If e.Button = MouseButtons.Left AndAlso button IsNot Nothing Then button.Selected = True
     End Sub
 End Class
