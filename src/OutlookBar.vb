@@ -103,16 +103,16 @@ Public Class OutlookBar
         Return Math.Max(0, (Height - StripHeight) \ ButtonHeight)
     End Function
 
-    Private Function ButtonBounds(ByVal index As Integer) As Rectangle
-        Dim rows As Integer = RowCount()
+    Private Function ButtonBounds(ByVal index As Integer, ByVal rows As Integer) As Rectangle
         If index < rows Then Return New Rectangle(0, index * ButtonHeight, Width, ButtonHeight)
         Return New Rectangle((index - rows) * StripHeight, Height - StripHeight, StripHeight, StripHeight)
     End Function
 
     ' The button, row or strip cell, that a point of the bar falls on; Nothing where there is none.
     Friend Function ButtonAt(ByVal point As Point) As OutlookBarButton
+        Dim rows As Integer = RowCount()
         For i As Integer = 0 To Buttons.Count - 1
-            If ButtonBounds(i).Contains(point) Then Return Buttons(i)
+            If ButtonBounds(i, rows).Contains(point) Then Return Buttons(i)
         Next
         Return Nothing
     End Function
@@ -143,7 +143,7 @@ Public Class OutlookBar
             format.LineAlignment = StringAlignment.Center
             For i As Integer = 0 To Buttons.Count - 1
                 Dim button As OutlookBarButton = Buttons(i)
-                Dim bounds As Rectangle = ButtonBounds(i)
+                Dim bounds As Rectangle = ButtonBounds(i, rows)
                 Dim colors As Color() = StateColors(button)
                 Using fill As New LinearGradientBrush(bounds, colors(0), colors(1), LinearGradientMode.Vertical)
                     g.FillRectangle(fill, bounds)
